@@ -21,8 +21,8 @@ Partial Public Class FrmH1015DK_設定
     'Windows フォーム デザイナを使用して変更できます。  
     'コード エディタを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
-        Me.CntFP = New cntFkeyPanel86.cntFkeyPanel86()
-        Me.CntHP = New cntHaedPanel86.cntHeadPanel86()
+        Me.CntFP = New cntFkeyPanel.cntFkeyPanel()
+        Me.CntHP = New cntHaedPanel.cntHeadPanel()
         Me.SuspendLayout()
         '
         'CntFP
@@ -57,7 +57,7 @@ Partial Public Class FrmH1015DK_設定
 
 #End Region
 
-    Friend WithEvents CntFP As cntFkeyPanel86.cntFkeyPanel86
-    Friend WithEvents CntHP As cntHaedPanel86.cntHeadPanel86
+    Friend WithEvents CntFP As cntFkeyPanel.cntFkeyPanel
+    Friend WithEvents CntHP As cntHaedPanel.cntHeadPanel
 
 End Class

@@ -1,4 +1,4 @@
-Imports cntHaedPanel86
+Imports cntHaedPanel
 Public Class FrmH1015DK_設定
 
     '

@@ -1,0 +1,41 @@
+-- Schema and seed rows of the tables H1015DK reads and writes (PostgreSQL stands in for Oracle).
+CREATE TABLE SYSTM (
+    KAISYA INTEGER PRIMARY KEY,
+    HAJIME INTEGER NOT NULL,   -- 期首 month
+    SIME   INTEGER NOT NULL    -- 締日 (0: month end)
+);
+CREATE TABLE TANTO (
+    KAISYA   INTEGER NOT NULL,
+    CD       INTEGER NOT NULL,
+    NAME     VARCHAR(40) NOT NULL,
+    PASSWORD INTEGER NOT NULL DEFAULT 0,   -- 0: none
+    LEVEL    INTEGER NOT NULL DEFAULT 0,
+    PRIMARY KEY (KAISYA, CD)
+);
+-- KUBN 7 holds H1015DK's figures: URIAGE approaches, SIIRE customers, ARARI contracts, ZAIKO budget.
+CREATE TABLE YOSAN (
+    KAISYA INTEGER NOT NULL,
+    TENPO  INTEGER NOT NULL,
+    KUBN   INTEGER NOT NULL,
+    CD     INTEGER NOT NULL,
+    YMD    INTEGER NOT NULL,
+    URIAGE NUMERIC(12) NOT NULL DEFAULT 0,
+    SIIRE  NUMERIC(12) NOT NULL DEFAULT 0,
+    ARARI  NUMERIC(12) NOT NULL DEFAULT 0,
+    ZAIKO  NUMERIC(12) NOT NULL DEFAULT 0,
+    TNMTNO INTEGER NOT NULL DEFAULT 0,
+    PGMID  VARCHAR(10) NOT NULL DEFAULT '',
+    PRIMARY KEY (KAISYA, TENPO, KUBN, CD, YMD)
+);
+CREATE TABLE MSG (
+    CD1  INTEGER NOT NULL,
+    CD2  INTEGER NOT NULL,
+    MSG1 VARCHAR(200) NOT NULL,
+    PRIMARY KEY (CD1, CD2)
+);
+
+INSERT INTO SYSTM VALUES (1, 4, 20);
+INSERT INTO TANTO VALUES (1, 1, '山田 太郎', 0, 1), (1, 2, '鈴木 花子', 1234, 2);
+INSERT INTO MSG VALUES (11, 11, '新規登録します。よろしいですか？'),
+                       (12, 12, '変更登録します。よろしいですか？'),
+                       (13, 13, '削除します。よろしいですか？');
