@@ -89,17 +89,16 @@ Partial Public Class mFrmH1015DK
         ' Set before pfc共通開始 is called.
         gobjCommDB.mstrPATH = gstrAPL_PATH
 
-        ' On failure the remaining load steps are skipped, so the helpers get no connection and
-        ' the settings stay unread.
+        ' On failure the program ends after the message.
         If gobjCommDB.pfc共通開始(Nothing) = False Then
             MsgBox("プログラム開始できませんでした。強制終了します。")
-            Exit Sub
+            End
         End If
 
-        ' Same as above: on failure nothing below runs.
+        ' Same as above: on failure the program ends.
         If gobjCommDB.pfcDBOpen() = False Then
             MsgBox("データベースに接続できませんでした。強制終了します。")
-            Exit Sub
+            End
         End If
 
         '接続設定後（オープン後）にコネクション変数代入

@@ -318,6 +318,7 @@ Partial Public Class mFrmH1015DK
                     End If
                 End If
                 .ShowDialog()
+                mblnChk_Cancel = False
 
                 If .mblnOutFlag Then
                     Select Case gFrmMs_Get.mintInMaster

@@ -51,7 +51,7 @@ Namespace frmMASTER_GET
                     End Using
                 End Using
             End If
-            If lvwMaster.Items.Count > 0 Then lvwMaster.Items(0).Selected = True
+            If lvwMaster.Items.Count > 0 Then lvwMaster.Items(0).Selected = True : lvwMaster.Items(0).Focused = True
             lvwMaster.Focus()
         End Sub
 
