@@ -41,16 +41,7 @@ Namespace NnsTextBox
         Public Property NnsSelAll As Boolean
         Public Property Nnsﾏｲﾅｽ As Boolean
 
-        ' Set on entry, cleared once the text passes: only a box that was entered is checked, as
-        ' focus leaves it (a closing form validates every child).
-        Private mblnEntered As Boolean
-
         Private Shared ReadOnly Shift_JIS As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
-
-        Protected Overrides Sub OnEnter(e As EventArgs)
-            mblnEntered = True
-            MyBase.OnEnter(e)
-        End Sub
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             MyBase.OnGotFocus(e)
@@ -76,7 +67,9 @@ Namespace NnsTextBox
         End Sub
 
         Protected Overrides Sub OnValidating(e As System.ComponentModel.CancelEventArgs)
-            If NnsExitCheck AndAlso mblnEntered Then
+            ' Only what the user typed is checked (a closing form validates every child, and the
+            ' screens put placeholders such as 0 in boxes themselves).
+            If NnsExitCheck AndAlso Modified Then
                 If Text = "" Then Text = NnsDefault
                 If Not fncValueCheck() Then
                     NnsErrValue = True
@@ -86,7 +79,7 @@ Namespace NnsTextBox
                     SelectAll()
                     Exit Sub
                 End If
-                mblnEntered = False
+                Modified = False
                 NnsErrValue = False
                 NnsErrValueSh = False
                 If NnsFormat <> "" AndAlso Text <> "" Then Text = Format(CDec(Text), NnsFormat)

@@ -103,24 +103,19 @@ Public Class EntryTests
     End Sub
 
     <Fact>
-    Public Sub DayFigures_TotalsFollow_OutOfRangeRefused()
+    Public Sub DayFigures_OutOfRangeRefused_TotalsFollow()
         Sql("DELETE FROM YOSAN WHERE CD = 1")
         Run(Sub()
                 Open()
                 EnterMonthStaff("2026/11", "1")
+                AnswerMsg()
+                Press("-5{ENTER}")
+                Assert.Contains("入力は 1-999 です。", Messages)
+                Assert.Equal("TxtAPP01", Focused())
                 Press("5{ENTER}2{ENTER}1{ENTER}7{ENTER}")
                 Assert.Equal("12", Ctl(Of TextBox)("TxtAPP32").Text)
                 Assert.Equal("2", Ctl(Of TextBox)("TxtSYU32").Text)
                 Assert.Equal("1", Ctl(Of TextBox)("TxtKEK32").Text)
-                Ui(Sub()
-                       Ctl(Of TextBox)("TxtAPP03").Focus()
-                       Ctl(Of TextBox)("TxtAPP03").Text = "1000"
-                   End Sub)
-                AnswerMsg()
-                Press("{ENTER}")
-                Assert.Contains("入力は 1-999 です。", Messages)
-                Assert.Equal("TxtAPP03", Focused())
-                Assert.Equal("12", Ctl(Of TextBox)("TxtAPP32").Text)
             End Sub)
     End Sub
 

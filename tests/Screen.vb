@@ -143,7 +143,7 @@ Public Module Screen
         Dim lngWindow = Ui(Function() If(Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal), Form).Handle.ToInt64())
         subXdotool("windowfocus --sync " & lngWindow)
         For Each mKey As Text.RegularExpressions.Match In Text.RegularExpressions.Regex.Matches(strKeys, "(\+?)\{(\w+)\}|[^{+]+")
-            Dim strArgs = "type --delay 30 """ & mKey.Value & """"
+            Dim strArgs = "type --delay 30 -- """ & mKey.Value & """"
             If mKey.Groups(2).Success Then
                 Dim strName = mKey.Groups(2).Value
                 Select Case strName
@@ -160,10 +160,11 @@ Public Module Screen
         Next
     End Sub
 
-    ' A mouse click in the middle of ctl.
+    ' A mouse click in the middle of ctl; the pointer then leaves, since resting on the key panel
+    ' tells the screen a key is about to be clicked.
     Public Sub Click(ctl As Control)
         Dim ptCenter = Ui(Function() ctl.PointToScreen(New Point(ctl.Width \ 2, ctl.Height \ 2)))
-        subXdotool("mousemove --sync " & ptCenter.X & " " & ptCenter.Y & " click 1")
+        subXdotool("mousemove --sync " & ptCenter.X & " " & ptCenter.Y & " click 1 mousemove 0 0")
         WaitIdle()
     End Sub
 
