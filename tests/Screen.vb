@@ -1,4 +1,4 @@
-' Test helper: runs the real screen on one UI thread under Xvfb, types into it with SendKeys and
+' Test helper: runs the real screen on one UI thread under Xvfb, types into it with xdotool and
 ' answers its modal dialogs (message boxes, password, lookup, calendar) in the order queued.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -168,7 +168,7 @@ Public Module Screen
         WaitIdle()
     End Sub
 
-    Public Sub subXdotool(strArgs As String)
+    Private Sub subXdotool(strArgs As String)
         Using prcKeys = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("xdotool", strArgs) With {.UseShellExecute = False})
             prcKeys.WaitForExit()
         End Using
