@@ -200,6 +200,15 @@ Partial Public Class mFrmH1015DK
             AddHandler cntTxtAPP(i).Validated, AddressOf SubTxtAPP_Comp
             AddHandler cntTxtSYU(i).Validated, AddressOf SubTxtSYU_Comp
             AddHandler cntTxtKEK(i).Validated, AddressOf SubTxtKEK_Comp
+            ' Leaving a box makes it the one a mode key returns to; a click selects its text.
+            For Each txtBox As Control In {cntTxtAPP(i), cntTxtSYU(i), cntTxtKEK(i)}
+                AddHandler txtBox.Leave, AddressOf subTextBox_Leave
+                AddHandler txtBox.MouseClick, AddressOf subTextBox_MouseClick
+            Next
+        Next
+        For Each txtBox As Control In {txtYYYYMM, txtTanto, TxtYOSAN99}
+            AddHandler txtBox.Leave, AddressOf subTextBox_Leave
+            AddHandler txtBox.MouseClick, AddressOf subTextBox_MouseClick
         Next
     End Sub
     ''' <summary>

@@ -43,6 +43,18 @@ Namespace NnsTextBox
 
         Private Shared ReadOnly Shift_JIS As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
 
+        ' As on Windows, text the program puts in the box is not the user's: it clears Modified
+        ' (Mono keeps it set).
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+                Modified = False
+            End Set
+        End Property
+
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             MyBase.OnGotFocus(e)
             If NnsSelAll Then SelectAll()

@@ -34,6 +34,14 @@ Namespace frmMASTER_GET
             Controls.Add(lvwMaster)
         End Sub
 
+        ' As on Windows, the control of the calling form that had the focus gets it back before
+        ' ShowDialog returns, so moving on from it raises its LostFocus (Mono leaves it unfocused).
+        Public Shadows Function ShowDialog() As DialogResult
+            Dim ctlCaller As Control = ActiveForm?.ActiveControl
+            ShowDialog = MyBase.ShowDialog()
+            ctlCaller?.Focus()
+        End Function
+
         ' Each showing lists the master afresh; 14 is the staff master.
         Protected Overrides Sub OnVisibleChanged(e As EventArgs)
             MyBase.OnVisibleChanged(e)

@@ -99,6 +99,10 @@ Public Class EntryTests
                 Assert.Equal("2", Ctl(Of TextBox)("txtTanto").Text)
                 Assert.Equal("鈴木 花子", Ctl(Of Label)("lblTantoNM").Text)
                 Assert.Equal("TxtAPP01", Focused())
+                ' The chosen staff member is checked as a typed one is: locked, new mode, the month's rows.
+                Assert.False(Ctl(Of TextBox)("txtTanto").Enabled)
+                Assert.Equal(gstr新規処理, Ctl(Of Label)("lbl処理区分").Text)
+                Assert.Equal("10/21日", Ctl(Of Label)("lblYYYYMM01").Text)
             End Sub)
     End Sub
 

@@ -10,6 +10,11 @@ Public Class KeyTests
                     Assert.Equal(CStr(objMode(1)), Ctl(Of Label)("lbl処理区分").Text)
                     Assert.Equal(CType(objMode(2), Color), Form.BackColor)
                 Next
+                ' A mode key puts the caret back in the box the user is in.
+                EnterMonthStaff("2026/11", "1")
+                Press("{F3}")
+                Press("{F7}")
+                Assert.Equal("txtYYYYMM", Focused())
             End Sub)
     End Sub
 
@@ -25,6 +30,10 @@ Public Class KeyTests
                 Assert.Equal("0", Ctl(Of TextBox)("txtTanto").Text)
                 Assert.Equal("", Ctl(Of Label)("lblTantoNM").Text)
                 Assert.Equal(StartTests.TodayMonth(), Ctl(Of TextBox)("txtYYYYMM").Text)
+                ' A staff code typed and not entered is dropped without a message.
+                Press("{ENTER}5{F3}")
+                Assert.DoesNotContain("入力は 1-99999 です。", Messages)
+                Assert.Equal("txtYYYYMM", Focused())
             End Sub)
     End Sub
 
@@ -82,6 +91,10 @@ Public Class KeyTests
                 Click(Ui(Function() Form.CntFP.Controls.OfType(Of Button)().First(Function(b) CInt(b.Tag) = 6)))
                 Assert.Equal(gstr新規処理, Ctl(Of Label)("lbl処理区分").Text)
                 Assert.Equal("txtYYYYMM", Focused())
+                ' A click into the filled month box selects its text, so typing replaces it.
+                Press("{ENTER}")
+                Click(Ctl(Of TextBox)("txtYYYYMM"))
+                Assert.Equal(7, Ui(Function() Ctl(Of TextBox)("txtYYYYMM").SelectionLength))
             End Sub)
     End Sub
 
