@@ -238,6 +238,7 @@ Partial Public Class mFrmH1015DK
                 ' Modal. The key panel is redrawn after the dialog closes.
                 Dim frmCLD As New FrmH1015DK_設定
                 Call frmCLD.ShowDialog()
+                frmCLD.Dispose()
                 frmCLD = Nothing
                 CntFP.cntsubFP_Disp(1)
             Case Else
@@ -282,13 +283,18 @@ Partial Public Class mFrmH1015DK
 
     Private Sub subHome_Key_Down(ByVal intTag As Integer)
         Dim intI As Integer
+        Dim intYYYYMM As Integer
 
         intI = mudt項目Data(intTag).mintHome
         ' A Home code of 900 opens the calendar instead of a master lookup. The month text yyyy/MM
         ' loses its slash and becomes yyyyMM, and times 100 plus 1 gives yyyyMM01, the first day
-        ' as yyyyMMdd.
+        ' as yyyyMMdd. Text that is no month (empty, letters, 2026/13) opens it at today.
         If intI = 900 Then
-            Call subCalender_Syori(intTag, CInt(Replace(txtYYYYMM.Text, "/", "")) * 100 + 1)
+            If Integer.TryParse(Replace(txtYYYYMM.Text, "/", ""), intYYYYMM) AndAlso IsDate(Format(intYYYYMM * 100 + 1, "0000/00/00")) Then
+                Call subCalender_Syori(intTag, intYYYYMM * 100 + 1)
+            Else
+                Call subCalender_Syori(intTag, Format(Now, "yyyyMMdd"))
+            End If
 
         Else
 
@@ -452,6 +458,8 @@ Partial Public Class mFrmH1015DK
             Catch ex As Exception
                 Call MsgBox("Xmlファイルは読めません")
                 sr.Close()
+                ' The screen cannot be laid out without its definition, so the program ends.
+                End
             End Try
         Else
             Call subXML_NoFile()
@@ -592,8 +600,12 @@ Partial Public Class mFrmH1015DK
         Dim dtmDATE As Date
         Dim intDate As Integer
         Dim intI As Integer
-        ' The month text must be yyyy/MM or yyyyMM digits. Empty or non-numeric text makes CInt
-        ' throw.
+        ' The month text must be yyyy/MM or yyyyMM digits. Empty or non-numeric text gets back the
+        ' month whose days are shown.
+        If Not IsNumeric(Replace(txtYYYYMM.Text, "/", "")) Then
+            txtYYYYMM.Text = Format(gobj日付管理.mintStart年月度, "0000/00")
+            Exit Sub
+        End If
         intDate = CInt(Replace(txtYYYYMM.Text, "/", "")) * 100 + 1
         '
         With gobj日付管理

@@ -309,6 +309,7 @@ Partial Public Class mFrmH1015DK
             End If
         End With
 
+        objFrmMCalendar.Dispose()
         objFrmMCalendar = Nothing
         Me.Refresh()
 

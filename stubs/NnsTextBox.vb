@@ -82,7 +82,8 @@ Namespace NnsTextBox
             ' Only what the user typed is checked (a closing form validates every child, and the
             ' screens put placeholders such as 0 in boxes themselves).
             If NnsExitCheck AndAlso Modified Then
-                If Text = "" Then Text = NnsDefault
+                ' The default stands for the user's text: a refused box stays refused.
+                If Text = "" Then Text = NnsDefault : Modified = True
                 If Not fncValueCheck() Then
                     NnsErrValue = True
                     NnsErrValueSh = True

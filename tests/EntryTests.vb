@@ -8,6 +8,16 @@ Public Class EntryTests
                 Press("2026/13{ENTER}")
                 Assert.Contains("入力は　年月　です。", Messages)
                 Assert.Equal("txtYYYYMM", Focused())
+                ' An emptied box is refused each time it is left. (With no window manager, a click
+                ' gives the screen the keys back after the second message.)
+                AnswerMsg()
+                AnswerMsg()
+                Press("{DEL}{ENTER}")
+                Click(Ctl(Of TextBox)("txtYYYYMM"))
+                Press("{ENTER}")
+                Assert.Equal(3, Messages.Where(Function(m) m = "入力は　年月　です。").Count())
+                Assert.Equal("txtYYYYMM", Focused())
+                Click(Ctl(Of TextBox)("txtYYYYMM"))
                 Press("202611{ENTER}")
                 Assert.Equal("txtTanto", Focused())
                 ' 締日 20: 2026/11 runs from 10/21 to 11/20, 31 days, so the 4th header shows.
@@ -39,6 +49,12 @@ Public Class EntryTests
     Public Sub MonthCalendar_HomeInMonthBox_PutsChosenMonth()
         Run(Sub()
                 Open()
+                ' An emptied month opens the calendar at today.
+                Dim dtmShown As Date
+                Answer(Of FrmMCalendar.mFrmMCalendar)(Sub(f) dtmShown = f.mclMCalender1.SelectionEnd, "{ESC}")
+                Press("{DEL}{HOME}")
+                Assert.Equal(Date.Today, dtmShown.Date)
+                Assert.Equal("txtYYYYMM", Focused())
                 Answer(Of FrmMCalendar.mFrmMCalendar)(Sub(f) f.mclMCalender1.SetDate(New Date(2027, 3, 10)), "{ENTER}")
                 Press("{HOME}")
                 Assert.Equal("2027/03", Ctl(Of TextBox)("txtYYYYMM").Text)
