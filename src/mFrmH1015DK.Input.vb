@@ -41,47 +41,47 @@ Partial Public Class mFrmH1015DK
         '
         With CntFP
             .mcntFPintF_FUNC(0) = True
-            .mcntFPintF_FUNC(1) = True
-            .mcntFPstrL_NAME(1) = "F1"
-            .mcntFPstrB_NAME(1) = "終了"
-            .mcntFPcolBColor(1) = System.Drawing.Color.LightCoral
-            .mcntFPcolFColor(1) = System.Drawing.Color.Black
+            .mcntFPintF_FUNC(F終了) = True
+            .mcntFPstrL_NAME(F終了) = "F1"
+            .mcntFPstrB_NAME(F終了) = "終了"
+            .mcntFPcolBColor(F終了) = System.Drawing.Color.LightCoral
+            .mcntFPcolFColor(F終了) = System.Drawing.Color.Black
             '
-            .mcntFPintF_FUNC(3) = False
-            .mcntFPstrL_NAME(3) = "F3"
-            .mcntFPstrB_NAME(3) = "中止"
-            .mcntFPcolBColor(3) = System.Drawing.Color.LightPink
-            .mcntFPcolFColor(3) = System.Drawing.Color.Red
+            .mcntFPintF_FUNC(F中止) = False
+            .mcntFPstrL_NAME(F中止) = "F3"
+            .mcntFPstrB_NAME(F中止) = "中止"
+            .mcntFPcolBColor(F中止) = System.Drawing.Color.LightPink
+            .mcntFPcolFColor(F中止) = System.Drawing.Color.Red
             '
-            .mcntFPintF_FUNC(5) = True
-            .mcntFPstrL_NAME(5) = "F5"
-            .mcntFPstrB_NAME(5) = "フリー"
-            .mcntFPcolBColor(5) = gcolBフリー
-            .mcntFPcolFColor(5) = gcolFフリー
+            .mcntFPintF_FUNC(Fフリー) = True
+            .mcntFPstrL_NAME(Fフリー) = "F5"
+            .mcntFPstrB_NAME(Fフリー) = "フリー"
+            .mcntFPcolBColor(Fフリー) = gcolBフリー
+            .mcntFPcolFColor(Fフリー) = gcolFフリー
             '
-            .mcntFPintF_FUNC(6) = True
-            .mcntFPstrL_NAME(6) = "F6"
-            .mcntFPstrB_NAME(6) = "新規"
-            .mcntFPcolBColor(6) = gcolB新規
-            .mcntFPcolFColor(6) = gcolF新規
+            .mcntFPintF_FUNC(F新規) = True
+            .mcntFPstrL_NAME(F新規) = "F6"
+            .mcntFPstrB_NAME(F新規) = "新規"
+            .mcntFPcolBColor(F新規) = gcolB新規
+            .mcntFPcolFColor(F新規) = gcolF新規
             '
-            .mcntFPintF_FUNC(7) = True
-            .mcntFPstrL_NAME(7) = "F7"
-            .mcntFPstrB_NAME(7) = "変更"
-            .mcntFPcolBColor(7) = gcolB変更
-            .mcntFPcolFColor(7) = gcolF変更
+            .mcntFPintF_FUNC(F変更) = True
+            .mcntFPstrL_NAME(F変更) = "F7"
+            .mcntFPstrB_NAME(F変更) = "変更"
+            .mcntFPcolBColor(F変更) = gcolB変更
+            .mcntFPcolFColor(F変更) = gcolF変更
             '
-            .mcntFPintF_FUNC(8) = True
-            .mcntFPstrL_NAME(8) = "F8"
-            .mcntFPstrB_NAME(8) = "削除"
-            .mcntFPcolBColor(8) = gcolB削除
-            .mcntFPcolFColor(8) = gcolF削除
+            .mcntFPintF_FUNC(F削除) = True
+            .mcntFPstrL_NAME(F削除) = "F8"
+            .mcntFPstrB_NAME(F削除) = "削除"
+            .mcntFPcolBColor(F削除) = gcolB削除
+            .mcntFPcolFColor(F削除) = gcolF削除
             '
-            .mcntFPintF_FUNC(9) = True
-            .mcntFPstrL_NAME(9) = "F9"
-            .mcntFPstrB_NAME(9) = "出力"
-            .mcntFPcolBColor(9) = gcolB印字
-            .mcntFPcolFColor(9) = gcolF印字
+            .mcntFPintF_FUNC(F出力) = True
+            .mcntFPstrL_NAME(F出力) = "F9"
+            .mcntFPstrB_NAME(F出力) = "出力"
+            .mcntFPcolBColor(F出力) = gcolB印字
+            .mcntFPcolFColor(F出力) = gcolF印字
             '
             .mcntFPintF_FUNC(F検索) = False
             .mcntFPstrL_NAME(F検索) = "F11"
@@ -155,8 +155,8 @@ Partial Public Class mFrmH1015DK
         Dim intTag As Integer
         If e.KeyCode = Keys.ShiftKey Then
             CntFP.cntsubFP_Disp(2)
-        ElseIf e.KeyCode >= 112 And e.KeyCode <= 135 Then
-            CntFP.cntFkey_Down_Chk(e.KeyCode - 111)
+        ElseIf e.KeyCode >= Keys.F1 And e.KeyCode <= Keys.F24 Then
+            CntFP.cntFkey_Down_Chk(e.KeyCode - Keys.F1 + 1)
             Exit Sub
         ElseIf e.KeyCode = Keys.Home Then
             ' A Tag of Nothing converts to 0, so an untagged control uses entry 0, whose Home is
@@ -191,28 +191,28 @@ Partial Public Class mFrmH1015DK
 
     Private Sub CntFP_cntFkey_Down(e As Integer) Handles CntFP.cntFkey_Down
         Select Case e
-            Case 1
+            Case F終了
                 Call subResetErr()
                 Me.Close()
-            Case 3 'Conteol_Cancel
+            Case F中止
                 Call subResetErr()
                 mblnChk_Cancel = True
                 Call sub画面初期化()
                 txtYYYYMM.Focus()
                 txtYYYYMM.SelectAll()
-            Case 5
+            Case Fフリー
                 mint処理区分 = フリー
                 Call sub処理区分画面設定()
-            Case 6
+            Case F新規
                 mint処理区分 = 新規
                 Call sub処理区分画面設定()
-            Case 7
+            Case F変更
                 mint処理区分 = 変更
                 Call sub処理区分画面設定()
-            Case 8
+            Case F削除
                 mint処理区分 = 削除
                 Call sub処理区分画面設定()
-            Case 9
+            Case F出力
                 Dim intRes As Integer
                 ' Waits until the report program exits, then clears the screen.
                 intRes = Shell("H1016DK.exe", AppWinStyle.NormalFocus, True)

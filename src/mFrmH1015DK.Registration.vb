@@ -96,21 +96,19 @@ Partial Public Class mFrmH1015DK
 
         ' Data exists. Mode 0 (not yet chosen) becomes change mode; change and delete are allowed;
         ' new mode is refused as already registered.
-        If mint処理区分 = 0 Or mint処理区分 = 2 Or mint処理区分 = 3 Then
+        If mint処理区分 = フリー Or mint処理区分 = 変更 Or mint処理区分 = 削除 Then
 
-            If mint処理区分 = 0 Then mint処理区分 = 2
+            If mint処理区分 = フリー Then mint処理区分 = 変更
 
             Call sub処理区分画面設定()
 
-            ' Fkey index is the key number minus one (1 is F02, 9 is F10). Higher indexes are the
-            ' named constants.
-            Fkey(1) = False            'F02検索
-            Fkey(3) = True            'F04削除
-            Fkey(5) = False            'F06
-            Fkey(6) = False            'F07
-            Fkey(7) = True            'F08カーソル←
-            Fkey(8) = True            'F09カーソル→
-            Fkey(9) = False            'F10カーソル↓
+            Fkey(F終了) = False
+            Fkey(F中止) = True
+            Fkey(Fフリー) = False
+            Fkey(F新規) = False
+            Fkey(F変更) = True
+            Fkey(F削除) = True
+            Fkey(F出力) = False
             Fkey(F検索) = False        'F検索
             Fkey(F実行) = True        'F実行
             Fkey(F担当) = False        'F担当
@@ -158,19 +156,19 @@ Partial Public Class mFrmH1015DK
 
         ' No data exists. Mode 0 becomes new mode; change and delete are refused because there is
         ' nothing to edit.
-        If mint処理区分 = 0 Or mint処理区分 = 1 Then
+        If mint処理区分 = フリー Or mint処理区分 = 新規 Then
 
-            mint処理区分 = 1
+            mint処理区分 = 新規
 
             Call sub処理区分画面設定()
 
-            Fkey(1) = True            'F02検索
-            Fkey(3) = True            'F04削除
-            Fkey(5) = False           'F06
-            Fkey(6) = False           'F07
-            Fkey(7) = False            'F08カーソル←
-            Fkey(8) = False            'F09カーソル→
-            Fkey(9) = False            'F10カーソル↓
+            Fkey(F終了) = True
+            Fkey(F中止) = True
+            Fkey(Fフリー) = False
+            Fkey(F新規) = False
+            Fkey(F変更) = False
+            Fkey(F削除) = False
+            Fkey(F出力) = False
             Fkey(F検索) = False        'F検索
             Fkey(F実行) = True        'F実行
             Fkey(F担当) = False        'F担当
@@ -321,13 +319,13 @@ Partial Public Class mFrmH1015DK
         TxtKEK32.Text = ""
 
 
-        Fkey(1) = True            'F02検索
-        Fkey(3) = True            'F04削除
-        Fkey(5) = True            'F06
-        Fkey(6) = True            'F07
-        Fkey(7) = True            'F08カーソル←
-        Fkey(8) = True            'F09カーソル→
-        Fkey(9) = True            'F10カーソル↓
+        Fkey(F終了) = True
+        Fkey(F中止) = True
+        Fkey(Fフリー) = True
+        Fkey(F新規) = True
+        Fkey(F変更) = True
+        Fkey(F削除) = True
+        Fkey(F出力) = True
         Fkey(F検索) = False       'F検索
         Fkey(F実行) = False       'F実行
         Fkey(F担当) = True        'F担当
@@ -336,7 +334,7 @@ Partial Public Class mFrmH1015DK
         Call subFkey_Function()
 
         ' A maintenance mode of 3 or more from the settings leaves the current mode as it is.
-        If gintIniメンテMode < 3 Then
+        If gintIniメンテMode < 削除 Then
 
             mint処理区分 = gintIniメンテMode
             Call sub処理区分画面設定()
@@ -386,21 +384,21 @@ Partial Public Class mFrmH1015DK
 
         ' Mode 1 is new, 2 is change, 3 is delete. Each mode fetches its own confirmation text. If
         ' the lookup fails, the Yes/No dialog still appears with no text.
-        If mint処理区分 = 1 Then
+        If mint処理区分 = 新規 Then
 
-            If gobjCommDB.FncGET_MSG(F検索, F検索) = True Then
+            If gobjCommDB.FncGET_MSG(11, 11) = True Then
                 strMSG = gobjCommDB.mstrMsg_1
             End If
 
-        ElseIf mint処理区分 = 2 Then
+        ElseIf mint処理区分 = 変更 Then
 
-            If gobjCommDB.FncGET_MSG(F実行, F実行) = True Then
+            If gobjCommDB.FncGET_MSG(12, 12) = True Then
                 strMSG = gobjCommDB.mstrMsg_1
             End If
 
-        ElseIf mint処理区分 = 3 Then
+        ElseIf mint処理区分 = 削除 Then
 
-            If gobjCommDB.FncGET_MSG(F担当, F担当) = True Then
+            If gobjCommDB.FncGET_MSG(13, 13) = True Then
                 strMSG = gobjCommDB.mstrMsg_1
             End If
 
@@ -414,9 +412,9 @@ Partial Public Class mFrmH1015DK
 
 Pro000:
 
-        If mint処理区分 = 1 Then
+        If mint処理区分 = 新規 Then
             Ret = Fnc新規処理()
-        ElseIf mint処理区分 = 2 Then
+        ElseIf mint処理区分 = 変更 Then
             Ret = Fnc変更処理()
         Else
             Ret = Fnc削除処理()
@@ -425,11 +423,11 @@ Pro000:
 
         If Ret = True Then
 
-            If mint処理区分 = 1 Then
+            If mint処理区分 = 新規 Then
                 CntFP.mcntFPstrMsg = "対象年月: " & Format(gintYYYYMM, "0000/00") & " " & "担当者: " & Format(glngTANTO, "0") & "を新規登録しました。"
-            ElseIf mint処理区分 = 2 Then
+            ElseIf mint処理区分 = 変更 Then
                 CntFP.mcntFPstrMsg = "対象年月: " & Format(gintYYYYMM, "0000/00") & " " & "担当者: " & Format(glngTANTO, "0") & " を変更登録しました。"
-            ElseIf mint処理区分 = 3 Then
+            ElseIf mint処理区分 = 削除 Then
                 CntFP.mcntFPstrMsg = "対象年月: " & Format(gintYYYYMM, "0000/00") & " " & "担当者: " & Format(glngTANTO, "0") & " を削除しました。"
             End If
 
