@@ -318,11 +318,11 @@ Partial Public Class mFrmH1015DK
     ''' Keeps only the year and month of the chosen date and drops the day.
     ''' </summary>
     Private Sub mclMCalender_Get(ByVal dtmOutdate As Date)
-        Dim intYYYYMM2 As Integer
+        Dim intYYYYMM As Integer
         ' The yyyyMM string is turned into an integer so the numeric format below can insert the
         ' slash, turning yyyyMM into "yyyy/MM".
-        intYYYYMM2 = Format(dtmOutdate, "yyyyMM")
-        txtYYYYMM.Text = Format(intYYYYMM2, "0000/00")
+        intYYYYMM = Format(dtmOutdate, "yyyyMM")
+        txtYYYYMM.Text = Format(intYYYYMM, "0000/00")
 
         ' After a month is picked, focus moves on to the staff box.
         txtTanto.Focus()

@@ -172,7 +172,7 @@ Partial Public Class mFrmH1015DK
             If txtTanto.Enabled = True Then
                 txtTanto.Focus()
             Else
-                Me.SelectNextControl(CType(txtTanto, Control), True, True, True, True)
+                Me.SelectNextControl(txtTanto, True, True, True, True)
             End If
             Exit Sub
         ElseIf e.KeyCode = Keys.PageDown Then
@@ -213,9 +213,8 @@ Partial Public Class mFrmH1015DK
                 mint処理区分 = 削除
                 Call sub処理区分画面設定()
             Case F出力
-                Dim intRes As Integer
                 ' Waits until the report program exits, then clears the screen.
-                intRes = Shell("H1016DK.exe", AppWinStyle.NormalFocus, True)
+                Shell("H1016DK.exe", AppWinStyle.NormalFocus, True)
                 Call sub画面初期化()
                 txtYYYYMM.Focus()
                 txtYYYYMM.SelectAll()
@@ -226,7 +225,7 @@ Partial Public Class mFrmH1015DK
                 ' While the shared error flag on NnsTextBox is set, F12 only moves focus on from
                 ' the panel and does not run the entry.
                 If NnsTextBox.NnsTextBox.NnsErrValueSh Then
-                    SelectNextControl(CType(CntFP, Control), True, True, True, True)
+                    SelectNextControl(CntFP, True, True, True, True)
                 Else
                     Call sub実行処理()
                 End If
