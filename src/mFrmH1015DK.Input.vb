@@ -6,7 +6,7 @@ Imports System.Xml.Serialization
 Partial Public Class mFrmH1015DK
     Inherits System.Windows.Forms.Form
 
-#Region "teble情報"
+#Region "table情報"
     '
     '
     '

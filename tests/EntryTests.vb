@@ -1,4 +1,4 @@
-' J3 month entry and the 月度 periods, J4 calendar, J5 staff entry, J6 staff lookup, J7 day figures.
+' Month entry and the 月度 periods, calendar, staff entry, staff lookup, day figures.
 Public Class EntryTests
 
     <Fact>

@@ -1,4 +1,4 @@
-' J11 mode keys, J12 cancel, J13 output, J14 change staff, J15 settings screen, J17 mouse and keys.
+' Mode keys, cancel, output, change staff, settings screen, mouse and keys.
 Public Class KeyTests
 
     <Fact>

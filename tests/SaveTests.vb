@@ -1,4 +1,4 @@
-' J8 save new, J9 change, J10 delete, and a failed write rolled back.
+' Save new, change, delete, and a failed write rolled back.
 Public Class SaveTests
 
     Private Shared Function Figure(strColumn As String, intYMD As Integer) As Object

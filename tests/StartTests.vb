@@ -1,4 +1,4 @@
-' J1 start, J2 startup staff check, J16 exit.
+' Start, startup staff check, exit.
 Public Class StartTests
 
     ' The 月度 that today falls in, with company 1's closing day 20.
